@@ -256,6 +256,6 @@ Public Class Linear08
         System.Diagnostics.Process.Start("https://www.beispielseite.example/Linear/Linear_Aufgabe59.pdf")
     End Sub
     Private Sub Loesung10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Loesung10.Click
-        System.Diagnostics.Process.Start("https://www.beispielseite.example/Linear/Linear_Aufgabe80.pdf")
+        System.Diagnostics.Process.Start("https://www.beispielseite.example/Linear/Linear_Aufgabe60.pdf")
     End Sub
 End Class

@@ -31,7 +31,7 @@ Public Class Linear09
         Text2.Text = "Um 7.20 Uhr fährt ein Personenzug vom Bahnhof ab. Um 8.40 Uhr folgt ihm vom " & vbLf & _
             "selben Bahnhof ein Schnellzug mit einer um 18 km/h höheren Geschwindigkeit." & vbLf & _
             "Er holt den Personenzug um 12.00 Uhr ein.            " & vbLf & _
-            "a) Welche Geschwindigkeit hat der Personenzug?      Die Geschwindigkeit ist 65 km/h." & vbLf & _
+            "a) Welche Geschwindigkeit hat der Personenzug?      Die Geschwindigkeit ist 45 km/h." & vbLf & _
             vbLf & _
             "b) Wie weit ist der Einholpunkt vom Ausgangsbahnhof entfernt?      "
         Aufgabe62.Enabled = False
