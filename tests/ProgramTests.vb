@@ -27,6 +27,13 @@ Public Class ProgramTests
         End Get
     End Property
 
+    Private ReadOnly folders As New List(Of String)
+
+    Private Function NewFolder() As String
+        folders.Add(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()))
+        Return Directory.CreateDirectory(folders.Last()).FullName
+    End Function
+
     Private Shared Function Shown(form As Form, prefix As String) As List(Of Control)
         Return Named(form, prefix).Where(Function(c) c.Visible).ToList()
     End Function
@@ -167,6 +174,9 @@ Public Class ProgramTests
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each form In Application.OpenForms.Cast(Of Form)().ToList()
             form.Close()
+        Next
+        For Each folder In folders
+            Directory.Delete(folder, True)
         Next
     End Sub
 End Class

@@ -58,10 +58,4 @@ Module Ui
         File.WriteAllText(path, "#!/bin/sh" & vbLf & script & vbLf)
         Process.Start("chmod", "+x """ & path & """").WaitForExit()
     End Sub
-
-    Function NewFolder() As String
-        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-        Directory.CreateDirectory(folder)
-        Return folder
-    End Function
 End Module
