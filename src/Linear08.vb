@@ -47,7 +47,7 @@ Public Class Linear08
         Loesung3.Focus()
     End Sub
     Private Sub Aufgabe54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe54.Click
-        Text4.Text = "Der Gewinn einer Lotterie wird nach Vereinbarung unter 3 Spieler verteilt" & vbLf & "A erhält ein Drittel + 1200 €, B ein Viertel + 1300 €, C ein Fünftel + 1400 €." & vbLf & "a) Wie hoch ist der Gewinn in €?                                                                        Der Gewinn beträgt               €.     " & vbLf & vbLf & "b) Wie viel € erhält B?     B erhält 5 000 €."
+        Text4.Text = "Der Gewinn einer Lotterie wird nach Vereinbarung unter 3 Spieler verteilt" & vbLf & "A erhält ein Drittel + 1200 €, B ein Viertel + 1300 €, C ein Fünftel + 1400 €." & vbLf & "a) Wie hoch ist der Gewinn in €?                                                                        Der Gewinn beträgt               €.     " & vbLf & vbLf & "b) Wie viel € erhält B?     B erhält 5 800 €."
         Aufgabe54.Enabled = False
         Eintrag4.Visible = True
         Eintrag4.Focus()
