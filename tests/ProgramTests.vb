@@ -133,9 +133,10 @@ Public Class ProgramTests
             Assert.Empty(Shown(rightForm, "Loesung"))
 
             box = wrongForm.Controls(pair(0))
+            Dim solutions = Shown(wrongForm, "Loesung").Count
             Assert.Equal({"Bitte eíne Eingabe machen!"}, Answer(box, ""))
             Assert.False(CType(box, RichTextBox).ReadOnly, pair(0))
-            Dim solutions = Shown(wrongForm, "Loesung").Count
+            Assert.Equal(solutions, Shown(wrongForm, "Loesung").Count)
             Assert.Equal({"Der Eintrag ist falsch. Die richtige Lösung wird eingetragen."}, Answer(box, "?"))
             Assert.Equal(pair(1), box.Text)
             Assert.True(CType(box, RichTextBox).ReadOnly, pair(0))
