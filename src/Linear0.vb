@@ -15,11 +15,18 @@ ByVal uFlags As UInteger) As Boolean
     Public Const SWP_NOMOVE As Integer = 2
     Private Sub Rechner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rechner.Click
         p = Process.Start("calc.exe")
-        ' Wait until the process accepts input, so MainWindowHandle points to a created window.
-        p.WaitForInputIdle()
-        ' New IntPtr(-1) is HWND_TOPMOST; NOMOVE and NOSIZE make the zero position and size
-        ' ignored.
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        Try
+            ' Wait until the process accepts input, so MainWindowHandle points to a created window.
+            p.WaitForInputIdle()
+            ' New IntPtr(-1) is HWND_TOPMOST; NOMOVE and NOSIZE make the zero position and size
+            ' ignored.
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        Catch ex As InvalidOperationException
+            ' calc.exe can hand the calculator on to another process and exit at once (current
+            ' Windows); this process then has no window to wait for or to keep on top.
+        Finally
+            p.Dispose()
+        End Try
     End Sub
     Private a As Integer
 

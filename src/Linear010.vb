@@ -79,8 +79,15 @@ Public Class Linear010
 
     Private Sub Rechner_Click(sender As Object, e As EventArgs)
         p = Process.Start("calc.exe")
-        p.WaitForInputIdle()
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        Try
+            p.WaitForInputIdle()
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        Catch ex As InvalidOperationException
+            ' calc.exe can hand the calculator on to another process and exit at once (current
+            ' Windows); this process then has no window to wait for or to keep on top.
+        Finally
+            p.Dispose()
+        End Try
     End Sub
 
     ''' <summary>

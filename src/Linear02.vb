@@ -115,12 +115,19 @@ Public Class Linear02
     Private Sub Rechner_Click(sender As Object, e As EventArgs)
         'Aufruf des Rechners für Berechnungen (immer im Vordergrund)
         p = Process.Start("calc.exe")
-        ' Waits until the calculator has created its window. Before that, MainWindowHandle can
-        ' still be zero and SetWindowPos would have nothing to act on.
-        p.WaitForInputIdle()
-        ' IntPtr(-1) is HWND_TOPMOST. With SWP_NOMOVE and SWP_NOSIZE, the four zero coordinates
-        ' are ignored and only the z-order changes.
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        Try
+            ' Waits until the calculator has created its window. Before that, MainWindowHandle can
+            ' still be zero and SetWindowPos would have nothing to act on.
+            p.WaitForInputIdle()
+            ' IntPtr(-1) is HWND_TOPMOST. With SWP_NOMOVE and SWP_NOSIZE, the four zero coordinates
+            ' are ignored and only the z-order changes.
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        Catch ex As InvalidOperationException
+            ' calc.exe can hand the calculator on to another process and exit at once (current
+            ' Windows); this process then has no window to wait for or to keep on top.
+        Finally
+            p.Dispose()
+        End Try
     End Sub
     ''' <summary>
     ''' Checking happens only on Enter (Chr(13)). The comparison is exact and case-sensitive, with

@@ -60,8 +60,15 @@ Public Class Linear03
     End Sub
     Private Sub Rechner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         p = System.Diagnostics.Process.Start("calc.exe")
-        p.WaitForInputIdle()
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        Try
+            p.WaitForInputIdle()
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        Catch ex As InvalidOperationException
+            ' calc.exe can hand the calculator on to another process and exit at once (current
+            ' Windows); this process then has no window to wait for or to keep on top.
+        Finally
+            p.Dispose()
+        End Try
     End Sub
     Private Sub Eintrag1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag1.KeyPress
         If e.KeyChar = ChrW(Keys.Return) Then

@@ -73,8 +73,15 @@ Public Class Linear04
 
     Private Sub Rechner_Click(sender As Object, e As EventArgs)
         p = Process.Start("calc.exe")
-        p.WaitForInputIdle()
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
+        Try
+            p.WaitForInputIdle()
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
+        Catch ex As InvalidOperationException
+            ' calc.exe can hand the calculator on to another process and exit at once (current
+            ' Windows); this process then has no window to wait for or to keep on top.
+        Finally
+            p.Dispose()
+        End Try
     End Sub
 
     Dim p As Process

@@ -103,12 +103,19 @@ Public Class Linear05
 
     Private Sub Rechner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         p = Process.Start("calc.exe")
-        ' MainWindowHandle needs calc's window to exist, so wait until it is idle. An
-        ' hWndInsertAfter of -1 puts the window in the topmost z-order, and SWP_NOSIZE Or
-        ' SWP_NOMOVE make the zero position and size arguments ignored.
-        p.WaitForInputIdle()
-        ' Rechner immer im Vordergrund halten
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
+        Try
+            ' MainWindowHandle needs calc's window to exist, so wait until it is idle. An
+            ' hWndInsertAfter of -1 puts the window in the topmost z-order, and SWP_NOSIZE Or
+            ' SWP_NOMOVE make the zero position and size arguments ignored.
+            p.WaitForInputIdle()
+            ' Rechner immer im Vordergrund halten
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
+        Catch ex As InvalidOperationException
+            ' calc.exe can hand the calculator on to another process and exit at once (current
+            ' Windows); this process then has no window to wait for or to keep on top.
+        Finally
+            p.Dispose()
+        End Try
     End Sub
 
     Private Sub Eintrag1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag1.KeyPress

@@ -46,14 +46,20 @@ Public Class Linear06
 
     Private Sub Rechner_Click(sender As Object, e As EventArgs)
         p = Process.Start("calc.exe")
+        Try
+            ' The main window handle is only reliable once the process has created its window and is
+            ' idle.
+            p.WaitForInputIdle()
 
-        ' The main window handle is only reliable once the process has created its window and is
-        ' idle.
-        p.WaitForInputIdle()
-
-        ' The handle -1 places the window above all non-topmost windows, and SWP_NOSIZE with
-        ' SWP_NOMOVE make the zero position and size arguments ignored.
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
+            ' The handle -1 places the window above all non-topmost windows, and SWP_NOSIZE with
+            ' SWP_NOMOVE make the zero position and size arguments ignored.
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
+        Catch ex As InvalidOperationException
+            ' calc.exe can hand the calculator on to another process and exit at once (current
+            ' Windows); this process then has no window to wait for or to keep on top.
+        Finally
+            p.Dispose()
+        End Try
     End Sub
 
     Private Sub Eintrag3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag3.KeyPress

@@ -138,11 +138,18 @@ Public Class Linear07
     ''' </summary>
     Private Sub Rechner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         p = Process.Start("calc.exe")
-        ' MainWindowHandle only exists once the process has a window. Waiting for input idle gives
-        ' it time to create one.
-        p.WaitForInputIdle()
-        ' An insert-after handle of -1 is HWND_TOPMOST, so the window stays in front of this form.
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        Try
+            ' MainWindowHandle only exists once the process has a window. Waiting for input idle gives
+            ' it time to create one.
+            p.WaitForInputIdle()
+            ' An insert-after handle of -1 is HWND_TOPMOST, so the window stays in front of this form.
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
+        Catch ex As InvalidOperationException
+            ' calc.exe can hand the calculator on to another process and exit at once (current
+            ' Windows); this process then has no window to wait for or to keep on top.
+        Finally
+            p.Dispose()
+        End Try
     End Sub
     Private Sub Eintrag1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag1.KeyPress
         ' Only Enter triggers a check. Other keys just type into the box.

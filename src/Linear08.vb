@@ -108,11 +108,18 @@ Public Class Linear08
         ' WaitForInputIdle must come first, because MainWindowHandle stays zero until the
         ' calculator has created its window.
         p = System.Diagnostics.Process.Start("calc.exe")
-        ' Warten, bis die Anwendung betriebsbereit ist.
-        p.WaitForInputIdle()
-        ' An insert-after handle of -1 is HWND_TOPMOST, so the calculator stays above this form.
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), _
-        0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
+        Try
+            ' Warten, bis die Anwendung betriebsbereit ist.
+            p.WaitForInputIdle()
+            ' An insert-after handle of -1 is HWND_TOPMOST, so the calculator stays above this form.
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), _
+            0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
+        Catch ex As InvalidOperationException
+            ' calc.exe can hand the calculator on to another process and exit at once (current
+            ' Windows); this process then has no window to wait for or to keep on top.
+        Finally
+            p.Dispose()
+        End Try
     End Sub
     Private Sub Eintrag2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag2.KeyPress
         ' Only Enter, Chr(13), triggers grading. Every other key goes into the box unchanged.

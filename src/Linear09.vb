@@ -118,12 +118,19 @@ Public Class Linear09
     ''' </summary>
     Private Sub Rechner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         p = Process.Start("calc.exe")
-        ' MainWindowHandle can be zero until the process has created its window, so this waits for
-        ' the first idle input loop.
-        p.WaitForInputIdle()
-        ' With SWP_NOMOVE and SWP_NOSIZE set, the zero position and size are ignored and only the
-        ' Z order changes.
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, (SWP_NOMOVE Or SWP_NOSIZE))
+        Try
+            ' MainWindowHandle can be zero until the process has created its window, so this waits for
+            ' the first idle input loop.
+            p.WaitForInputIdle()
+            ' With SWP_NOMOVE and SWP_NOSIZE set, the zero position and size are ignored and only the
+            ' Z order changes.
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, (SWP_NOMOVE Or SWP_NOSIZE))
+        Catch ex As InvalidOperationException
+            ' calc.exe can hand the calculator on to another process and exit at once (current
+            ' Windows); this process then has no window to wait for or to keep on top.
+        Finally
+            p.Dispose()
+        End Try
     End Sub
     Private Sub Eintrag3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag3.KeyPress
         ' Only Enter (13) triggers the check. Other keys are typed as normal, up to the box's

@@ -57,15 +57,25 @@ Public Class ProgramTests
         Assert.Same(contents, mainForm)
     End Sub
 
+    ''' <summary>
+    ''' A calc.exe that hands the calculator on to another process exits at once, mostly while the
+    ''' click waits for it and now and then before; a thousand clicks make both happen. Then one
+    ''' that stays running.
+    ''' </summary>
     <Fact>
     Public Sub RechnerStartsTheCalculatorFoundOnPath()
         Dim folder = NewFolder()
         Dim calculator = Path.Combine(folder, "calc.exe")
-        WriteProgram(calculator, "touch ""$0.started""; sleep 2")
+        WriteProgram(calculator, "")
         Dim oldPath = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", folder & ":" & oldPath)
         Try
             My.Forms.Linear0.Show()
+            For clicks = 1 To 1000
+                Dim failure = Record.Exception(Sub() Click(My.Forms.Linear0.Rechner))
+                Assert.True(failure Is Nothing, failure?.InnerException?.Message)
+            Next
+            WriteProgram(calculator, "touch ""$0.started""; sleep 2")
             Click(My.Forms.Linear0.Rechner)
             Dim waited = Stopwatch.StartNew()
             Do Until File.Exists(calculator & ".started") OrElse waited.ElapsedMilliseconds > 5000
