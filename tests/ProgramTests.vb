@@ -64,18 +64,22 @@ Public Class ProgramTests
     ''' </summary>
     <Fact>
     Public Sub RechnerStartsTheCalculatorFoundOnPath()
+        Dim exitsAtOnce = NewFolder()
+        WriteProgram(Path.Combine(exitsAtOnce, "calc.exe"), "")
+        ' A calculator that stays running is written apart, so that late starts of the one that exits
+        ' at once can't read its script.
         Dim folder = NewFolder()
         Dim calculator = Path.Combine(folder, "calc.exe")
-        WriteProgram(calculator, "")
+        WriteProgram(calculator, "touch ""$0.started""; sleep 2")
         Dim oldPath = Environment.GetEnvironmentVariable("PATH")
-        Environment.SetEnvironmentVariable("PATH", folder & ":" & oldPath)
+        Environment.SetEnvironmentVariable("PATH", exitsAtOnce & ":" & oldPath)
         Try
             My.Forms.Linear0.Show()
             For clicks = 1 To 1000
                 Dim failure = Record.Exception(Sub() Click(My.Forms.Linear0.Rechner))
                 Assert.True(failure Is Nothing, failure?.InnerException?.Message)
             Next
-            WriteProgram(calculator, "touch ""$0.started""; sleep 2")
+            Environment.SetEnvironmentVariable("PATH", folder & ":" & oldPath)
             Click(My.Forms.Linear0.Rechner)
             Dim waited = Stopwatch.StartNew()
             Do Until File.Exists(calculator & ".started") OrElse waited.ElapsedMilliseconds > 5000
